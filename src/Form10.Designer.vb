@@ -92,7 +92,7 @@ Partial Class Form10
         'OleDbConnection1
         '
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\Pro" & _
-        "gram\BelmeVo\Neptunus\Neptunus.mdb;Mode=Share Deny None;Extended Propertie" & _
+        "gram\SB Lorbenor\Neptunus\Neptunus.mdb;Mode=Share Deny None;Extended Propertie" & _
         "s="""";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Datab" & _
         "ase Password="""";Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=0;Jet O" & _
         "LEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New" & _

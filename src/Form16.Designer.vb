@@ -176,7 +176,7 @@ Partial Class Form16
         'OleDbConnection1
         '
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C" & _
-        ":\Program\Exempelforetag\Neptunus\Neptunus.mdb;Mode=Share Deny None;Extended Prope" & _
+        ":\Program\SB Lorbenor\Neptunus\Neptunus.mdb;Mode=Share Deny None;Extended Prope" & _
         "rties="""";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Data" & _
         "base Password="""";Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=0;Jet O" & _
         "LEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New" & _

@@ -237,7 +237,7 @@ Partial Public Class Form19
         'OleDbConnection1
         '
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password=""""" & _
-            ";User ID=Admin;Data Source=C:\Program\Exempelskolan\Neptunus\Neptunus.mdb;Mode=S" & _
+            ";User ID=Admin;Data Source=C:\Program\SB Lorbenor\Neptunus\Neptunus.mdb;Mode=S" & _
             "hare Deny None;Extended Properties="""";Jet OLEDB:System database="""";Jet OLEDB:" & _
             "Registry Path="""";Jet OLEDB:Database Password="""";Jet OLEDB:Engine Type=5;Jet OLE" & _
             "DB:Database Locking Mode=0;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global " & _

@@ -135,7 +135,7 @@ Partial Class Form52
         'OleDbConnection1
         '
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password=""""" & _
-        ";User ID=Admin;Data Source=C:\Program\Exempelbolaget\Neptunus\Neptunus.mdb;Mode" & _
+        ";User ID=Admin;Data Source=C:\Program\SB Lorbenor\Neptunus\Neptunus.mdb;Mode" & _
         "=Share Deny None;Extended Properties="""";Jet OLEDB:System database="""";Jet OLED" & _
         "B:Registry Path="""";Jet OLEDB:Database Password="""";Jet OLEDB:Engine Type=5;Jet" & _
         " OLEDB:Database Locking Mode=0;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Glo" & _

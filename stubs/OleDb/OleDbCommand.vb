@@ -56,8 +56,16 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
+        ''' <summary>
+        ''' The rows are read at once, so that no SQLite statement is left holding the file open
+        ''' once the connection is closed.
+        ''' </summary>
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As Common.DbDataReader
-            Return ToSqlite().ExecuteReader(behavior)
+            Using command As SqliteCommand = ToSqlite(), reader As SqliteDataReader = command.ExecuteReader()
+                Dim rows As New DataTable
+                rows.Load(reader)
+                Return rows.CreateDataReader()
+            End Using
         End Function
 
         Protected Overrides Function CreateDbParameter() As Common.DbParameter

@@ -97,4 +97,29 @@ Public Class DataEntryTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub AnEmptySearchFindsNothing()
+        Dim table As DataTable = Search("Form3", "Innehavare", "TextBox1", "Button2", "DataGrid1")
+        Dim window As Form = OpenWindows().Single()
+
+        Find(Of TextBox)(window, "TextBox1").Text = ""
+        Click(Find(Of Button)(window, "Button2"))
+
+        Assert.Empty(table.Rows)
+    End Sub
+
+    <Fact>
+    Public Sub SparaOfARowChangedSinceTheSearchThrowsAndSaysNothing()
+        Dim table As DataTable = Search("Form3", "Innehavare", "TextBox1", "Button2", "DataGrid1")
+        Execute("UPDATE Parkering SET [Kö 1] = ? WHERE Innehavare = ?", "Cecilia", "Anna Berg")
+        table.Select("Innehavare = 'Anna Berg'")(0)("Betalt") = 100
+
+        Assert.Throws(Of DBConcurrencyException)(Sub() Click(Find(Of Button)(OpenWindows().Single(), "Button1")))
+
+        Assert.Empty(Shown)
+        Dim stored As DataRow = Query("SELECT * FROM Parkering WHERE Innehavare = ?", "Anna Berg").Rows(0)
+        Assert.Equal("Cecilia", stored("Kö 1"))
+        Assert.Equal(DBNull.Value, stored("Betalt"))
+    End Sub
+
 End Class

@@ -19,22 +19,27 @@ Public Module Ui
     End Function
 
     ''' <summary>
-    ''' Clicks and returns the texts of the message boxes that the click showed, each closed as OK.
+    ''' The texts of the message boxes that the last click showed, each closed as OK.
+    ''' </summary>
+    Public ReadOnly Shown As New List(Of String)
+
+    ''' <summary>
+    ''' Clicks and returns the texts of the message boxes that the click showed.
     ''' </summary>
     Public Function Click(ByVal item As Object) As List(Of String)
-        Dim shown As New List(Of String)
+        Shown.Clear()
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
                     For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(AddressOf IsMessageBox).ToList()
-                        shown.Add(MessageText(box))
+                        Shown.Add(MessageText(box))
                         box.Close()
                     Next
                 End Sub
             timer.Start()
             CallByName(item, "PerformClick", CallType.Method)
         End Using
-        Return shown
+        Return Shown
     End Function
 
     ''' <summary>

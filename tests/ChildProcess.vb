@@ -1,12 +1,13 @@
 ''' <summary>
 ''' Runs the program as a child process of a test: starts its entry point, prints each window that
-''' opens and each message box, which it closes, and clicks the login window's button that the
-''' test names.
+''' opens, with its controls, and each message box, which it closes. Once the login window is open,
+''' it clicks the button that the test names, or with none, ends the program.
 ''' </summary>
 Public Module ChildProcess
 
     <STAThread()> Public Sub Main(ByVal args() As String)
         Dim seen As New HashSet(Of Form)
+        Dim clicked As Boolean = False
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
@@ -17,10 +18,14 @@ Public Module ChildProcess
                     If Ui.IsMessageBox(window) Then
                         Console.WriteLine("message " & Ui.MessageText(window))
                         window.Close()
-                    ElseIf window.Name = "Form48" AndAlso args.Length > 0 Then
-                        Ui.Find(Of Button)(window, args(0)).PerformClick()
-                    ElseIf window.Name = "Form48" Then
-                        Application.Exit()
+                    ElseIf window.Name = "Form48" AndAlso Not clicked Then
+                        clicked = True
+                        If args.Length > 0 Then
+                            ' Clicked after this tick, so that the timer goes on ticking while a message box is open.
+                            window.BeginInvoke(New Action(AddressOf Ui.Find(Of Button)(window, args(0)).PerformClick))
+                        Else
+                            Application.Exit()
+                        End If
                     End If
                 Next
             End Sub

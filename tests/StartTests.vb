@@ -1,6 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
@@ -8,21 +5,6 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 Public Class StartTests
     Inherits WindowTest
-
-    ''' <summary>
-    ''' Runs the program in a child process on the data folder, as ChildProcess drives it, and
-    ''' returns what it printed once it has ended.
-    ''' </summary>
-    Protected Function RunProgram(ByVal ParamArray args() As String) As String()
-        Dim start As New ProcessStartInfo("mono", """" & New Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath & """ " & String.Join(" ", args)) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Folder}
-        Using child As Process = Process.Start(start)
-            Dim output As String = child.StandardOutput.ReadToEnd()
-            Assert.True(child.WaitForExit(60000))
-            Assert.True(child.ExitCode = 0, child.StandardError.ReadToEnd())
-            Return output.Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
-        End Using
-    End Function
 
     <Fact>
     Public Sub TheLoginWindowOpensFirstWithItsFieldsAndButtons()

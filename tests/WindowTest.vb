@@ -1,4 +1,6 @@
+Imports System.Diagnostics
 Imports System.IO
+Imports System.Reflection
 Imports Mono.Data.Sqlite
 
 ''' <summary>
@@ -66,6 +68,21 @@ Public MustInherit Class WindowTest
         Dim window As Form = CType(Activator.CreateInstance(GetType(WindowsApplication17.Form1).Assembly.GetType("WindowsApplication17." & name)), Form)
         window.Show()
         Return window
+    End Function
+
+    ''' <summary>
+    ''' Runs the program in a child process on the data folder, as ChildProcess drives it, and
+    ''' returns what it printed once it has ended.
+    ''' </summary>
+    Protected Function RunProgram(ByVal ParamArray args() As String) As String()
+        Dim start As New ProcessStartInfo("mono", """" & New Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath & """ " & String.Join(" ", args)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Folder}
+        Using child As Process = Process.Start(start)
+            Dim output As Threading.Tasks.Task(Of String) = child.StandardOutput.ReadToEndAsync()
+            If Not child.WaitForExit(60000) Then child.Kill()
+            Assert.True(child.HasExited AndAlso child.ExitCode = 0, output.Result & child.StandardError.ReadToEnd())
+            Return output.Result.Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+        End Using
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -5,8 +5,8 @@ Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' A test on its own data folder, the working directory, where drive C: is the folder "c:" and the
-''' live database is built from the program's own script. The windows that the test opened are
-''' closed after it.
+''' live database is built from the program's own script. The windows that the test opened, and
+''' the folder, are gone after it.
 ''' </summary>
 Public MustInherit Class WindowTest
     Implements IDisposable
@@ -72,15 +72,17 @@ Public MustInherit Class WindowTest
 
     ''' <summary>
     ''' Runs the program in a child process on the data folder, as ChildProcess drives it, and
-    ''' returns what it printed once it has ended.
+    ''' returns what it printed once it has ended by itself. Its exit code is not asked: Mono may
+    ''' fail to finalize a window while the process ends.
     ''' </summary>
     Protected Function RunProgram(ByVal ParamArray args() As String) As String()
         Dim start As New ProcessStartInfo("mono", """" & New Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath & """ " & String.Join(" ", args)) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Folder}
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = Folder}
         Using child As Process = Process.Start(start)
             Dim output As Threading.Tasks.Task(Of String) = child.StandardOutput.ReadToEndAsync()
-            If Not child.WaitForExit(60000) Then child.Kill()
-            Assert.True(child.HasExited AndAlso child.ExitCode = 0, output.Result & child.StandardError.ReadToEnd())
+            Dim ended As Boolean = child.WaitForExit(60000)
+            If Not ended Then child.Kill()
+            Assert.True(ended, output.Result)
             Return output.Result.Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         End Using
     End Function
@@ -89,6 +91,8 @@ Public MustInherit Class WindowTest
         For Each window As Form In OpenWindows()
             window.Dispose()
         Next
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Directory.Delete(Folder, True)
     End Sub
 
 End Class

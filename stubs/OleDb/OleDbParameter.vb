@@ -1,4 +1,5 @@
 ' Stand-in for System.Data.OleDb.OleDbParameter, with the two constructors that the designers use.
+' SQLite takes each value with its own type, so the OLE DB type is not kept.
 
 Namespace Global.System.Data.OleDb
 
@@ -14,18 +15,14 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, ByVal srcVersion As DataRowVersion, ByVal value As Object)
             Me.ParameterName = parameterName
-            Me.OleDbType = dbType
             Me.Size = size
             Me.Direction = direction
             Me.IsNullable = isNullable
-            Me.Precision = precision
-            Me.Scale = scale
             Me.SourceColumn = srcColumn
             Me.SourceVersion = srcVersion
             Me.Value = value
         End Sub
 
-        Public Property OleDbType() As OleDbType
         Public Overrides Property DbType() As DbType = DbType.Object
         Public Overrides Property Direction() As ParameterDirection = ParameterDirection.Input
         Public Overrides Property IsNullable() As Boolean

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' The login and its licence check, the system administration behind its own login, and the
 ''' year-end archive.

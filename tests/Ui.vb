@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the program's windows as a user does: finds their controls by name, clicks, and reads
 ''' and closes the message boxes that a click shows.

@@ -1,6 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-Imports System.Reflection
 Imports Mono.Data.Sqlite
 
 ''' <summary>

@@ -29,7 +29,7 @@ Public Module Ui
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
-                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(AddressOf IsMessageBox).ToList()
+                    For Each box As Form In OpenWindows().Where(AddressOf IsMessageBox)
                         Shown.Add(MessageText(box))
                         box.Close()
                     Next

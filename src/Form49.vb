@@ -29,8 +29,9 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2004.mdb"
         ' The copy must come before any DELETE, because the year file is the only record of the
-        ' data this handler erases.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        ' data this handler erases. It never overwrites: a year archived before throws here and
+        ' keeps its file.
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
         ' Each DELETE runs on its own connection, opened just before and closed just after. No
         ' connection from this form is left holding the file when a restore button later copies
         ' over it.
@@ -140,7 +141,7 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2005.mdb"
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
@@ -242,7 +243,7 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2006.mdb"
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
@@ -344,7 +345,7 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2007.mdb"
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
@@ -447,7 +448,7 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2008.mdb"
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
@@ -548,7 +549,7 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2009.mdb"
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
         Me.OleDbConnection1.Close()
@@ -650,7 +651,7 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2010.mdb"
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
@@ -751,7 +752,7 @@ Public Class Form49
         MittDirectory = "c:\program\sb lorbenor\neptunus\neptunus.mdb"
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2011.mdb"
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
@@ -853,7 +854,7 @@ Public Class Form49
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2012.mdb"
 
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()
@@ -956,7 +957,7 @@ Public Class Form49
         MittNyaDirectory = "c:\program\sb lorbenor\neptunus\neptunus2013.mdb"
 
         ' Copy before emptying. A failed copy leaves the live tables untouched.
-        FileCopy(MittDirectory, MittNyaDirectory)
+        IO.File.Copy(MittDirectory, MittNyaDirectory)
 
         Me.OleDbConnection1.Open()
         Me.OleDbCommand1.ExecuteNonQuery()

@@ -16,7 +16,7 @@ Partial Public Class Form48
         OleDbConnection2.Open()
         If OleDbCommand1.ExecuteScalar() = OleDbCommand2.ExecuteScalar() Then
             OleDbDataAdapter1.SelectCommand.Parameters("användare").Value = TextBox1.Text
-            OleDbDataAdapter1.SelectCommand.Parameters("lösen").Value = TextBox2.Text
+            OleDbDataAdapter1.SelectCommand.Parameters("lösen").Value = Form50.Lösenhash(TextBox2.Text)
             DataSet271.Clear()
             'Om det finns data bekräftas inloggning, annars Error.
             If OleDbDataAdapter1.Fill(DataSet271) Then
@@ -34,7 +34,7 @@ Partial Public Class Form48
             'IF Rätt datum jämfört med utgånagskod
             If DateTimePicker1.Value <= OleDbCommand3.ExecuteScalar Then
                 OleDbDataAdapter1.SelectCommand.Parameters("användare").Value = TextBox1.Text
-                OleDbDataAdapter1.SelectCommand.Parameters("lösen").Value = TextBox2.Text
+                OleDbDataAdapter1.SelectCommand.Parameters("lösen").Value = Form50.Lösenhash(TextBox2.Text)
                 DataSet271.Clear()
                 If OleDbDataAdapter1.Fill(DataSet271) Then
                     Dim NewMDIChild As New Form1

@@ -13,7 +13,7 @@ Public Class AdministrationTests
         Directory.CreateDirectory(Path.Combine(Folder, Path.GetDirectoryName(LicenceFile)))
         ExecuteOn(LicenceFile, Script("30days_Neptunus.sql"))
         ' The user and password that the login window holds are right: only the licence stops them.
-        Execute("INSERT INTO Användare (Användare, Lösen, Nivå) VALUES (?, ?, ?)", "Neptunus", "TextBox2", "1")
+        Execute("INSERT INTO Användare (Användare, Lösen, Nivå) VALUES (?, ?, ?)", "Neptunus", WindowsApplication17.Form50.Lösenhash("TextBox2"), "1")
 
         Dim output() As String = RunProgram("Button1")
 
@@ -28,9 +28,14 @@ Public Class AdministrationTests
         Click(Find(Of Button)(users, "Button1"))
         CType(Find(Of DataGrid)(users, "DataGrid1").DataSource, DataTable).Rows.Add("rektor", "hemligt", "1")
         Click(Find(Of Button)(users, "Button2"))
+        Assert.DoesNotContain("hemligt", Query("SELECT Lösen FROM Användare").Rows(0).ItemArray)
+        ' A later save of the user, the password untouched, keeps it.
+        Click(Find(Of Button)(users, "Button1"))
+        CType(Find(Of DataGrid)(users, "DataGrid1").DataSource, DataTable).Rows(0)("Nivå") = "2"
+        Click(Find(Of Button)(users, "Button2"))
         Dim login As Form = Open("Form50")
         Find(Of TextBox)(login, "TextBox1").Text = "rektor"
-        Find(Of TextBox)(login, "TextBox3").Text = "1"
+        Find(Of TextBox)(login, "TextBox3").Text = "2"
 
         Find(Of TextBox)(login, "TextBox2").Text = "fel"
         Assert.Equal({"felaktig användare eller lösen"}, Click(Find(Of Button)(login, "Button2")))
@@ -81,6 +86,17 @@ Public Class AdministrationTests
 
         Assert.Equal({"Databasen är återställd"}, Click(Find(Of Button)(window, "Button11")))
         Assert.Equal(Enumerable.Repeat(1L, 28), RowsIn(LiveDatabase))
+    End Sub
+
+    <Fact>
+    Public Sub ArchivingTheSameYearAgainThrowsAndKeepsTheArchive()
+        Execute("INSERT INTO Parkering (Innehavare) VALUES (?)", "Anna Berg")
+        Dim window As Form = Open("Form49")
+        Click(Find(Of Button)(window, "Button1"))
+
+        Assert.Throws(Of IOException)(Sub() Click(Find(Of Button)(window, "Button1")))
+
+        Assert.Equal(1, QueryOn(Archive2004, "SELECT * FROM Parkering").Rows.Count)
     End Sub
 
     <Fact>

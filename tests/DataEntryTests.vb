@@ -89,8 +89,9 @@ Public Class DataEntryTests
         Dim stored As DataTable = Query("SELECT * FROM [" & table.TableName & "]")
         Assert.Equal({"Anna Borg", "Anna Ny", "Bo Ek"}, Names(stored, nameColumn))
         For Each row As DataRow In stored.Select("[" & nameColumn & "] LIKE 'Anna*'")
+            ' Lösen is stored as its hash, which the administration tests check.
             For Each column As DataColumn In table.Columns
-                If IsWritten(column) AndAlso column.ColumnName <> nameColumn Then
+                If IsWritten(column) AndAlso column.ColumnName <> nameColumn AndAlso column.ColumnName <> "Lösen" Then
                     Assert.Equal(Sample(column), Convert.ChangeType(row(column.ColumnName), column.DataType))
                 End If
             Next

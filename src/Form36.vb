@@ -1,7 +1,7 @@
 Partial Public Class Form36
 
     ''' <summary>
-    ''' An empty window: the first commit holds nothing of it but the menu item that opens it.
+    ''' An empty window, opened from its menu item.
     ''' </summary>
     Public Sub New()
         MyBase.New()

@@ -11,9 +11,7 @@ Public Class Form10
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim vikarie As String
-        vikarie = TextBox1.Text
-        OleDbDataAdapter2.SelectCommand.Parameters("vikarie").Value = vikarie
+        OleDbDataAdapter2.SelectCommand.Parameters("vikarie").Value = TextBox1.Text
         ' Clearing discards unsaved grid edits and keeps earlier search results out of the grid.
         DataSet111.Clear()
         OleDbDataAdapter2.Fill(DataSet111)

@@ -13,8 +13,8 @@ Public Class Form21
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The text is the LIKE pattern, so wildcards typed by staff widen the match.
         OleDbDataAdapter1.SelectCommand.Parameters("elev").Value = TextBox1.Text
-        DataSet241.Clear()
         ' Clear first, or the previous pupil's rows stay in the grid.
+        DataSet241.Clear()
         OleDbDataAdapter1.Fill(DataSet241)
 
     End Sub
